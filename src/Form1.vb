@@ -1,0 +1,35 @@
+Public Class Form1
+    Sub DropShadow(ByVal lbl As Label, ByVal e As PaintEventArgs, ByVal x As Integer, ByVal y As Integer, ByVal ShadowColor As Color)
+
+        Dim NewFont As New Font(lbl.Font, lbl.Font.Style)
+        With e
+            ' The label has already painted its own text; refilling the background hides it before
+            ' redrawing.
+            .Graphics.FillRectangle(New SolidBrush(lbl.BackColor), lbl.DisplayRectangle)
+            .Graphics.DrawString(lbl.Text, NewFont, New SolidBrush(ShadowColor), 0 + x, 0 + y)
+            ' Drawn after the shadow so the text sits on top of it.
+            .Graphics.DrawString(lbl.Text, NewFont, New SolidBrush(lbl.ForeColor), 0, 0)
+        End With
+        NewFont = Nothing
+    End Sub
+
+    Private Sub Label1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Label1.Paint
+    
+        ' Sender must be a Label; the shadow sits 2 pixels right and 3 pixels down.
+        DropShadow(sender, e, 2, 3, Color.Gold)
+    End Sub
+
+    Private Sub Label2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Label2.Paint
+        DropShadow(sender, e, 2, 3, Color.Gold)
+    End Sub
+    Private Sub Label3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Label3.Paint
+        DropShadow(sender, e, 2, 3, Color.Gold)
+    End Sub
+    Private Sub Label4_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Label4.Paint
+        DropShadow(sender, e, 2, 3, Color.Gold)
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
