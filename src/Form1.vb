@@ -5,12 +5,15 @@ Public Class Form1
         With e
             ' The label has already painted its own text; refilling the background hides it before
             ' redrawing.
-            .Graphics.FillRectangle(New SolidBrush(lbl.BackColor), lbl.DisplayRectangle)
-            .Graphics.DrawString(lbl.Text, NewFont, New SolidBrush(ShadowColor), 0 + x, 0 + y)
-            ' Drawn after the shadow so the text sits on top of it.
-            .Graphics.DrawString(lbl.Text, NewFont, New SolidBrush(lbl.ForeColor), 0, 0)
+            Using BackBrush As New SolidBrush(lbl.BackColor), ShadowBrush As New SolidBrush(ShadowColor), TextBrush As New SolidBrush(lbl.ForeColor)
+                .Graphics.FillRectangle(BackBrush, lbl.DisplayRectangle)
+                ' Drawn in the label's rectangle so that a fixed-size label's text wraps as the label's own does.
+                .Graphics.DrawString(lbl.Text, NewFont, ShadowBrush, New RectangleF(0 + x, 0 + y, lbl.DisplayRectangle.Width, lbl.DisplayRectangle.Height))
+                ' Drawn after the shadow so the text sits on top of it.
+                .Graphics.DrawString(lbl.Text, NewFont, TextBrush, lbl.DisplayRectangle)
+            End Using
         End With
-        NewFont = Nothing
+        NewFont.Dispose()
     End Sub
 
     Private Sub Label1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Label1.Paint
