@@ -8,7 +8,7 @@ Public Class Form1
             Using BackBrush As New SolidBrush(lbl.BackColor), ShadowBrush As New SolidBrush(ShadowColor), TextBrush As New SolidBrush(lbl.ForeColor)
                 .Graphics.FillRectangle(BackBrush, lbl.DisplayRectangle)
                 ' Drawn in the label's rectangle so that a fixed-size label's text wraps as the label's own does.
-                .Graphics.DrawString(lbl.Text, NewFont, ShadowBrush, New RectangleF(0 + x, 0 + y, lbl.DisplayRectangle.Width, lbl.DisplayRectangle.Height))
+                .Graphics.DrawString(lbl.Text, NewFont, ShadowBrush, New RectangleF(x, y, lbl.DisplayRectangle.Width, lbl.DisplayRectangle.Height))
                 ' Drawn after the shadow so the text sits on top of it.
                 .Graphics.DrawString(lbl.Text, NewFont, TextBrush, lbl.DisplayRectangle)
             End Using
