@@ -1,19 +1,17 @@
 Public Class Form1
     Sub DropShadow(ByVal lbl As Label, ByVal e As PaintEventArgs, ByVal x As Integer, ByVal y As Integer, ByVal ShadowColor As Color)
 
-        Dim NewFont As New Font(lbl.Font, lbl.Font.Style)
         With e
             ' The label has already painted its own text; refilling the background hides it before
             ' redrawing.
             Using BackBrush As New SolidBrush(lbl.BackColor), ShadowBrush As New SolidBrush(ShadowColor), TextBrush As New SolidBrush(lbl.ForeColor)
                 .Graphics.FillRectangle(BackBrush, lbl.DisplayRectangle)
                 ' Drawn in the label's rectangle so that a fixed-size label's text wraps as the label's own does.
-                .Graphics.DrawString(lbl.Text, NewFont, ShadowBrush, New RectangleF(x, y, lbl.DisplayRectangle.Width, lbl.DisplayRectangle.Height))
+                .Graphics.DrawString(lbl.Text, lbl.Font, ShadowBrush, New RectangleF(x, y, lbl.DisplayRectangle.Width, lbl.DisplayRectangle.Height))
                 ' Drawn after the shadow so the text sits on top of it.
-                .Graphics.DrawString(lbl.Text, NewFont, TextBrush, lbl.DisplayRectangle)
+                .Graphics.DrawString(lbl.Text, lbl.Font, TextBrush, lbl.DisplayRectangle)
             End Using
         End With
-        NewFont.Dispose()
     End Sub
 
     Private Sub Label1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Label1.Paint
